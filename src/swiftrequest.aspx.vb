@@ -96,7 +96,11 @@ Public Class SwiftRequest
 
             End If
             LoadDetails()
-            PopulateCurrency()
+            If IsPostBack Then
+                GetCurrencyAccount()
+            Else
+                PopulateCurrency()
+            End If
 
         Catch ex As Exception
             Show(ex.Message)
@@ -186,6 +190,9 @@ Public Class SwiftRequest
                 If (ds.Tables.Count > 0 AndAlso ds.Tables(0).Rows.Count > 0) Then
                     uxCurrency.SelectedValue = ds.Tables(0).Rows(0).Item("CURRENCY").ToString()
                     uxCurrency.Enabled = False
+                ElseIf Not uxCurrency.Enabled Then
+                    uxCurrency.ClearSelection()
+                    uxCurrency.Enabled = True
                 End If
             End If
 
@@ -225,7 +232,7 @@ Public Class SwiftRequest
             Show("Enter Contact Name")
             valid = False
             Return valid
-        ElseIf uxCurrency.SelectedValue = "0" Then
+        ElseIf uxCurrency.SelectedValue = "Select" Then
             Show("Select Currency")
             valid = False
             Return valid

@@ -33,9 +33,9 @@ Public Class HelpDeskService
         Return InDataSet(Data.Tables("Currency").Copy())
     End Function
 
-    ' The account's currency, as column CURRENCY.
+    ' The account's currency, as column CURRENCY; no row for an account without a currency of its own.
     Public Function GetCurrencyAccount(ByVal accountId As Integer, ByVal orgElementId As Integer) As DataSet Implements IRequest.GetCurrencyAccount
-        Dim currency As DataTable = New DataView(Data.Tables("Account"), "AccountId = '" & accountId & "' AND OrgElementId = '" & orgElementId & "'", "", DataViewRowState.CurrentRows).ToTable(False, "CurrencyId")
+        Dim currency As DataTable = New DataView(Data.Tables("Account"), "AccountId = '" & accountId & "' AND OrgElementId = '" & orgElementId & "' AND CurrencyId IS NOT NULL", "", DataViewRowState.CurrentRows).ToTable(False, "CurrencyId")
         currency.Columns(0).ColumnName = "CURRENCY"
         Return InDataSet(currency)
     End Function

@@ -45,6 +45,18 @@ Public Class SwiftRequestTests
     End Sub
 
     <Fact>
+    Public Sub AnAccountWithoutItsOwnCurrencyAsksForOneAndSavesTheOneChosen()
+        Dim browser As New Browser()
+        browser.PostBack(New Dictionary(Of String, String) From {{Grid & "ctl02$uxselectrdo", Nothing}, {Grid & "ctl05$uxselectrdo", "uxselectrdo"}}, Browser.Prefix & Grid & "ctl05$uxselectrdo")
+        Assert.Empty(browser.Matches(SelectedCurrency))
+        Assert.Empty(browser.Matches("<select [^>]*(aspNetDisabled)"))
+        Submit(browser, FilledForm())
+        Assert.Equal({"Select Currency"}, browser.Alerts())
+        Submit(browser, FilledForm("uxCurrency", "3"))
+        Assert.Matches("^Wire Transfer request submitted successfully", Assert.Single(browser.Alerts()))
+    End Sub
+
+    <Fact>
     Public Sub PagingShowsTheNextAccountsWithTheFirstSelected()
         Dim browser As New Browser()
         browser.PostBack(New Dictionary(Of String, String), Browser.Prefix & "uxAccWireTransferGrid", "Page$2")
