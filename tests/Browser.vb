@@ -1,5 +1,6 @@
-' Drives the page over HTTP as a browser does: it keeps the session cookie and, on each postback, sends the
-' form's fields back (__VIEWSTATE and __EVENTVALIDATION among them) with what the user changed.
+' Drives the page over HTTP as a browser does: it names itself a browser (so the page sends its client script),
+' keeps the session cookie and, on each postback, sends the form's fields back (__VIEWSTATE and __EVENTVALIDATION
+' among them) with what the user changed.
 Public Class Browser
 
     Public Const Prefix As String = "ctl00$CPH_HelpDesk$"
@@ -8,6 +9,7 @@ Public Class Browser
     Private Page As String
 
     Public Sub New()
+        Client.DefaultRequestHeaders.UserAgent.ParseAdd("Mozilla/5.0")
         Page = Client.GetStringAsync(SiteUrl).Result
     End Sub
 

@@ -110,6 +110,7 @@ Public Class SwiftRequestTests
     <Fact>
     Public Sub SubmitAnswersTheFormsOwnMessageForAMistake()
         Dim browser As New Browser()
+        Assert.Equal({"True"}, browser.Matches("vldSummary\.showmessagebox = ""(\w+)"""))
         Submit(browser, FilledForm("uxswiftdate$uxDate", Date.Now.AddDays(2).ToString("yyyy-MM-dd")))
         Assert.Equal({"Wire transfer date can not be greater than todays date."}, browser.Alerts())
         Submit(browser, FilledForm("uxswiftdate$uxDate", Date.Now.ToString("yyyy-MM-dd"), "uxBankIdentifier", ""))

@@ -51,7 +51,7 @@ Namespace ASP
             ctrl.ApplyStyleSheetSkin(Me)
             ctrl.ID = "vldSummary"
             ctrl.DisplayMode = ValidationSummaryDisplayMode.BulletList
-            ctrl.ShowMessageBox = False
+            ctrl.ShowMessageBox = True
             ctrl.ShowSummary = False
             ctrl.HeaderText = "Please Enter valid Email ID "
             Return ctrl
