@@ -295,8 +295,10 @@ Public Class SwiftRequest
             uxAccWireTransferGrid.DataSource = ds.Tables("Account")
             uxAccWireTransferGrid.DataBind()
 
-            Dim rdo As RadioButton = DirectCast(uxAccWireTransferGrid.Rows(0).Cells(0).FindControl("uxselectrdo"), RadioButton)
-            rdo.Checked = True
+            If uxAccWireTransferGrid.Rows.Count > 0 Then
+                Dim rdo As RadioButton = DirectCast(uxAccWireTransferGrid.Rows(0).Cells(0).FindControl("uxselectrdo"), RadioButton)
+                rdo.Checked = True
+            End If
         Catch ex As Exception
             Throw ex
         End Try

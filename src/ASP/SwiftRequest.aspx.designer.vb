@@ -115,7 +115,7 @@ Namespace ASP
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control7(ByVal __ctrl As TableItemStyle)
             __ctrl.HorizontalAlign = HorizontalAlign.Center
-            __ctrl.CssClass = ".selnora-th"
+            __ctrl.CssClass = "selnora-th"
         End Sub
 
         <DebuggerNonUserCode()>
@@ -128,7 +128,7 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control9(ByVal __ctrl As TableItemStyle)
-            __ctrl.CssClass = ".selnora-th"
+            __ctrl.CssClass = "selnora-th"
             __ctrl.HorizontalAlign = HorizontalAlign.Left
         End Sub
 
@@ -149,7 +149,7 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control12(ByVal __ctrl As TableItemStyle)
-            __ctrl.CssClass = ".selnora-th"
+            __ctrl.CssClass = "selnora-th"
             __ctrl.HorizontalAlign = HorizontalAlign.Left
         End Sub
 
@@ -164,7 +164,7 @@ Namespace ASP
 
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control14(ByVal __ctrl As TableItemStyle)
-            __ctrl.CssClass = ".selnora-th"
+            __ctrl.CssClass = "selnora-th"
             __ctrl.HorizontalAlign = HorizontalAlign.Left
         End Sub
 
@@ -241,7 +241,7 @@ Namespace ASP
         <DebuggerNonUserCode()>
         Private Sub __BuildControl__control20(ByVal __ctrl As TableItemStyle)
             __ctrl.HorizontalAlign = HorizontalAlign.Left
-            __ctrl.CssClass = ".selnora-th"
+            __ctrl.CssClass = "selnora-th"
         End Sub
 
         <DebuggerNonUserCode()>
