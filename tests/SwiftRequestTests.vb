@@ -4,6 +4,7 @@ Public Class SwiftRequestTests
     Private Const Grid As String = "uxAccWireTransferGrid$"
     Private Const SelectedCurrency As String = "<option selected=""selected"" value=""(\d+)"""
     Private Const CheckedAccount As String = "\$(ctl\d+)\$uxselectrdo"" value=""uxselectrdo"" checked"
+    Private Const LockedCurrency As String = "<select [^>]*(aspNetDisabled)"
 
     Private Shared Function FilledForm(ByVal ParamArray changes() As String) As Dictionary(Of String, String)
         Dim form As New Dictionary(Of String, String) From {
@@ -17,6 +18,11 @@ Public Class SwiftRequestTests
         Next
         Return form
     End Function
+
+    ' Clicks the radio of the grid row named (ctl02 is the first) in place of the one checked now.
+    Private Shared Sub ChooseAccount(ByVal browser As Browser, ByVal checkedRow As String, ByVal row As String)
+        browser.PostBack(New Dictionary(Of String, String) From {{Grid & checkedRow & "$uxselectrdo", Nothing}, {Grid & row & "$uxselectrdo", "uxselectrdo"}}, Browser.Prefix & Grid & row & "$uxselectrdo")
+    End Sub
 
     Private Shared Sub Submit(ByVal browser As Browser, ByVal form As Dictionary(Of String, String))
         form("uxSave") = "Submit"
@@ -32,14 +38,14 @@ Public Class SwiftRequestTests
         Assert.Equal({"ctl02"}, browser.Matches(CheckedAccount))
         Assert.Equal({"Select", "USD", "EUR", "GBP", "INR"}, browser.Matches("<option [^>]*>([^<]*)</option>"))
         Assert.Equal({"1"}, browser.Matches(SelectedCurrency))
-        Assert.Single(browser.Matches("<select [^>]*(aspNetDisabled)"))
+        Assert.Single(browser.Matches(LockedCurrency))
         Assert.Empty(browser.Alerts())
     End Sub
 
     <Fact>
     Public Sub ChoosingAnotherAccountMakesTheCurrencyFollowIt()
         Dim browser As New Browser()
-        browser.PostBack(New Dictionary(Of String, String) From {{Grid & "ctl02$uxselectrdo", Nothing}, {Grid & "ctl03$uxselectrdo", "uxselectrdo"}}, Browser.Prefix & Grid & "ctl03$uxselectrdo")
+        ChooseAccount(browser, "ctl02", "ctl03")
         Assert.Equal({"ctl03"}, browser.Matches(CheckedAccount))
         Assert.Equal({"2"}, browser.Matches(SelectedCurrency))
     End Sub
@@ -47,9 +53,9 @@ Public Class SwiftRequestTests
     <Fact>
     Public Sub AnAccountWithoutItsOwnCurrencyAsksForOneAndSavesTheOneChosen()
         Dim browser As New Browser()
-        browser.PostBack(New Dictionary(Of String, String) From {{Grid & "ctl02$uxselectrdo", Nothing}, {Grid & "ctl05$uxselectrdo", "uxselectrdo"}}, Browser.Prefix & Grid & "ctl05$uxselectrdo")
+        ChooseAccount(browser, "ctl02", "ctl05")
         Assert.Empty(browser.Matches(SelectedCurrency))
-        Assert.Empty(browser.Matches("<select [^>]*(aspNetDisabled)"))
+        Assert.Empty(browser.Matches(LockedCurrency))
         Submit(browser, FilledForm())
         Assert.Equal({"Select Currency"}, browser.Alerts())
         Submit(browser, FilledForm("uxCurrency", "3"))
