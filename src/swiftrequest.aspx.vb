@@ -119,7 +119,7 @@ Public Class SwiftRequest
                 Dim rdo As RadioButton = DirectCast(uxAccWireTransferGrid.Rows(i).Cells(0).FindControl("uxselectrdo"), RadioButton)
 
                 If rdo.Checked = True Then
-                    accorgid = CInt(Convert.ToInt64(Convert.ToInt32(uxAccWireTransferGrid.DataKeys(i)("OrgElementId"))))
+                    accorgid = Convert.ToInt32(uxAccWireTransferGrid.DataKeys(i)("OrgElementId"))
                 End If
             Next
 
@@ -328,7 +328,7 @@ Public Class SwiftRequest
                 If rdo.Checked = True Then
 
                     ViewState("AccountId") = (TryCast(uxAccWireTransferGrid.Rows(i).Cells(0).FindControl("hidgridaccountId"), HiddenField)).Value
-                    accorgid = CInt(Convert.ToInt64(Convert.ToInt32(uxAccWireTransferGrid.DataKeys(i)("OrgElementId"))))
+                    accorgid = Convert.ToInt32(uxAccWireTransferGrid.DataKeys(i)("OrgElementId"))
                     Session("HelpDesk_AccountId") = haccid.Value
                     Session("SelectedAccorgId") = accorgid
                 End If
@@ -345,9 +345,9 @@ Public Class SwiftRequest
 
             If DirectCast(uxAccWireTransferGrid.Rows(e.NewEditIndex).FindControl("uxShowBalance"), LinkButton).Text = "Show Balance" Then
 
-                Dim balance As String = (DirectCast(uxAccWireTransferGrid.Rows(e.NewEditIndex).FindControl("hdBalance"), HiddenField)).Value
+                Dim balance As String = DirectCast(uxAccWireTransferGrid.Rows(e.NewEditIndex).FindControl("hdBalance"), HiddenField).Value
 
-                DirectCast(uxAccWireTransferGrid.Rows(e.NewEditIndex).FindControl("uxShowBalance"), LinkButton).Text = Math.Abs((CDbl(balance))).ToString("F2") + IIf(CDbl(balance) > 0, " Cr ", " Dr ")
+                DirectCast(uxAccWireTransferGrid.Rows(e.NewEditIndex).FindControl("uxShowBalance"), LinkButton).Text = Math.Abs(CDbl(balance)).ToString("F2") + IIf(CDbl(balance) > 0, " Cr ", " Dr ")
                 DirectCast(uxAccWireTransferGrid.Rows(e.NewEditIndex).FindControl("uxShowBalance"), LinkButton).ForeColor = System.Drawing.Color.Navy
                 DirectCast(uxAccWireTransferGrid.Rows(e.NewEditIndex).FindControl("uxHideBalance"), LinkButton).Visible = True
             Else
