@@ -316,8 +316,6 @@ Public Class SwiftRequest
     End Sub
 
     Private Sub LoadDetails()
-        Dim ds As New DataSet
-
         Try
 
             Dim accorgid As Integer
@@ -327,7 +325,7 @@ Public Class SwiftRequest
 
                 If rdo.Checked = True Then
 
-                    ViewState("AccountId") = (TryCast(uxAccWireTransferGrid.Rows(i).Cells(0).FindControl("hidgridaccountId"), HiddenField)).Value
+                    ViewState("AccountId") = haccid.Value
                     accorgid = Convert.ToInt32(uxAccWireTransferGrid.DataKeys(i)("OrgElementId"))
                     Session("HelpDesk_AccountId") = haccid.Value
                     Session("SelectedAccorgId") = accorgid
