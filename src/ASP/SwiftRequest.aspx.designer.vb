@@ -27,7 +27,7 @@ Namespace ASP
                 dependencies(3) = "~/SwiftRequest.aspx"
                 dependencies(4) = "~/UserControls/HorizontalMenu.ascx.vb"
                 dependencies(5) = "~/UserControls/VerticalMenu.ascx.vb"
-                dependencies(6) = "~/UserControls/PELRAVIADatePicker.ascx.vb"
+                dependencies(6) = "~/UserControls/PelraviaDatePicker.ascx.vb"
                 dependencies(7) = "~/SwiftRequest.aspx.vb"
                 dependencies(8) = "~/UserControls/PelraviaDatePicker.ascx"
                 dependencies(9) = "~/HelpDesk.master.vb"
