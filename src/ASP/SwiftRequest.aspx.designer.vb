@@ -92,9 +92,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control6(ByVal sender As Object, ByVal e As EventArgs)
-            Dim dataItemContainer As IDataItemContainer
             Dim target As HiddenField = CType(sender, HiddenField)
-            dataItemContainer = CType(target.BindingContainer, IDataItemContainer)
             target.Value = Convert.ToString(Me.Eval("AccountId"), CultureInfo.CurrentCulture)
         End Sub
 
@@ -200,9 +198,7 @@ Namespace ASP
         End Function
 
         Public Sub __DataBinding__control18(ByVal sender As Object, ByVal e As EventArgs)
-            Dim dataItemContainer As IDataItemContainer
             Dim target As HiddenField = CType(sender, HiddenField)
-            dataItemContainer = CType(target.BindingContainer, IDataItemContainer)
             target.Value = Convert.ToString(Me.Eval("Balance"), CultureInfo.CurrentCulture)
         End Sub
 
