@@ -5,6 +5,8 @@ Public Class SwiftRequestTests
     Private Const SelectedCurrency As String = "<option selected=""selected"" value=""(\d+)"""
     Private Const CheckedAccount As String = "\$(ctl\d+)\$uxselectrdo"" value=""uxselectrdo"" checked"
     Private Const LockedCurrency As String = "<select [^>]*(aspNetDisabled)"
+    Private Const AccountNumber As String = "<td align=""left"">([^<]*)</td>"
+    Private Const BalanceLink As String = "uxShowBalance_\d""[^>]*>([^<]*)<"
 
     Private Shared Function FilledForm(ByVal ParamArray changes() As String) As Dictionary(Of String, String)
         Dim form As New Dictionary(Of String, String) From {
@@ -33,7 +35,7 @@ Public Class SwiftRequestTests
     Public Sub OpeningTheFormListsTheUsersAccountsAndLocksTheFirstAccountsCurrency()
         Dim browser As New Browser()
         Assert.InRange(Date.Parse(browser.Field("uxswiftdate$uxDate"), CultureInfo.InvariantCulture), Date.Now.AddMinutes(-10), Date.Now)
-        Assert.Equal({"0011-2000-0101", "0012-3000-0102", "0011-2000-0103", "0013-3000-0104", "0012-2000-0105"}, browser.Matches("<td align=""left"">([^<]*)</td>"))
+        Assert.Equal({"0011-2000-0101", "0012-3000-0102", "0011-2000-0103", "0013-3000-0104", "0012-2000-0105"}, browser.Matches(AccountNumber))
         Assert.Single(browser.Matches("0011-2000-0101</td><td>(Savings)</td><td>Main Street</td>"))
         Assert.Equal({"ctl02"}, browser.Matches(CheckedAccount))
         Assert.Equal({"Select", "USD", "EUR", "GBP", "INR"}, browser.Matches("<option [^>]*>([^<]*)</option>"))
@@ -66,7 +68,7 @@ Public Class SwiftRequestTests
     Public Sub PagingShowsTheNextAccountsWithTheFirstSelected()
         Dim browser As New Browser()
         browser.PostBack(New Dictionary(Of String, String), Browser.Prefix & "uxAccWireTransferGrid", "Page$2")
-        Assert.Equal({"0013-2000-0106", "0011-3000-0107"}, browser.Matches("<td align=""left"">([^<]*)</td>"))
+        Assert.Equal({"0013-2000-0106", "0011-3000-0107"}, browser.Matches(AccountNumber))
         Assert.Equal({"ctl02"}, browser.Matches(CheckedAccount))
     End Sub
 
@@ -75,10 +77,10 @@ Public Class SwiftRequestTests
         Dim browser As New Browser()
         browser.PostBack(New Dictionary(Of String, String), Browser.Prefix & Grid & "ctl02$uxShowBalance")
         browser.PostBack(New Dictionary(Of String, String), Browser.Prefix & Grid & "ctl03$uxShowBalance")
-        Assert.Equal({"2500.50 Cr ", "1520.26 Dr ", "Show Balance"}, browser.Matches("uxShowBalance_\d""[^>]*>([^<]*)<").Take(3))
+        Assert.Equal({"2500.50 Cr ", "1520.26 Dr ", "Show Balance"}, browser.Matches(BalanceLink).Take(3))
         Assert.Equal(2, browser.Matches("(Hide Balance)").Length)
         browser.PostBack(New Dictionary(Of String, String), Browser.Prefix & Grid & "ctl02$uxHideBalance")
-        Assert.Equal({"Show Balance", "1520.26 Dr "}, browser.Matches("uxShowBalance_\d""[^>]*>([^<]*)<").Take(2))
+        Assert.Equal({"Show Balance", "1520.26 Dr "}, browser.Matches(BalanceLink).Take(2))
         Assert.Single(browser.Matches("(Hide Balance)"))
     End Sub
 
